@@ -1,0 +1,139 @@
+Option Strict Off
+Option Explicit On
+Friend Class frmMain
+	Inherits System.Windows.Forms.Form
+
+	Public Sub New()
+		MyBase.New()
+		If m_vb6FormDefInstance Is Nothing Then
+			If m_InitializingDefInstance Then
+				m_vb6FormDefInstance = Me
+			Else
+				Try
+					' If this assembly has no entry point the lookup throws, and the empty Catch
+					' leaves the default instance unset.
+					If System.Reflection.Assembly.GetExecutingAssembly.EntryPoint.DeclaringType Is Me.GetType Then
+						m_vb6FormDefInstance = Me
+					End If
+				Catch
+				End Try
+			End If
+		End If
+		InitializeComponent()
+	End Sub
+
+#Region "Upgrade Support "
+	Private Shared m_vb6FormDefInstance As frmMain
+	Private Shared m_InitializingDefInstance As Boolean
+	Public Shared Property DefInstance() As frmMain
+		Get
+			' A disposed default instance is replaced, so the getter never returns a closed form.
+			If m_vb6FormDefInstance Is Nothing OrElse m_vb6FormDefInstance.IsDisposed Then
+				m_InitializingDefInstance = True
+				m_vb6FormDefInstance = New frmMain
+				m_InitializingDefInstance = False
+			End If
+			DefInstance = m_vb6FormDefInstance
+		End Get
+		Set(ByVal Value As frmMain)
+			m_vb6FormDefInstance = Value
+		End Set
+	End Property
+#End Region
+
+	Private Sub Command10_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles writeArrayCommand.Click
+		Dim rError As Byte
+		' An upper bound of 8 gives nine elements; only 0 to 7 are filled, so wData(8) stays zero.
+		Dim wData(8) As Byte
+		' Text is parsed as hex into a Byte. Empty or non-hex text throws, and values over FF
+		' overflow.
+		wData(0) = "&H" & Text10.Text
+		wData(1) = "&H" & Text11.Text
+		wData(2) = "&H" & Text12.Text
+		wData(3) = "&H" & Text13.Text
+		wData(4) = "&H" & Text14.Text
+		wData(5) = "&H" & Text15.Text
+		wData(6) = "&H" & Text16.Text
+		wData(7) = "&H" & Text17.Text
+		rError = MPUI2CWriteArray(CByte("&H" & deviceAddress.Text), CByte("&H" & subAddress.Text), CInt(nBytesArray.Text), wData(0))
+		errorCodeArrayLabel.Text = Hex(rError)
+	End Sub
+
+	Private Sub Command11_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles readArrayCommand.Click
+		Dim rData(8) As Byte
+
+		Dim rError As Byte
+		rError = MPUI2CReadArray(CByte("&H" & deviceAddress.Text), CShort("&H" & subAddress.Text), CInt(nBytesArray.Text), rData(0))
+		' On a nonzero error code the eight result labels keep their previous values.
+		If (rError = 0) Then
+			Label30.Text = Hex(rData(0))
+			Label31.Text = Hex(rData(1))
+			Label32.Text = Hex(rData(2))
+			Label33.Text = Hex(rData(3))
+			Label34.Text = Hex(rData(4))
+			Label35.Text = Hex(rData(5))
+			Label36.Text = Hex(rData(6))
+			Label37.Text = Hex(rData(7))
+		End If
+		errorCodeArrayLabel.Text = Hex(rError)
+	End Sub
+
+	Private Sub Command5_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles setFrequencyButton.Click
+		Dim rError As Integer
+		rError = MPUSetI2CFrequency(CShort(Text1.Text))
+	End Sub
+
+	Private Sub Command6_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles writeCommand.Click
+		Dim rError As Byte
+		Dim wSubAddress As Byte
+		Dim wNbytes As Byte
+		Dim wData As Byte
+		wSubAddress = "&H" & deviceAddress.Text
+		' The count is parsed as hex here, whereas nBytesArray is read as decimal by CInt.
+		wNbytes = "&H" & nBytes.Text
+		wData = "&H" & writeData.Text
+		rError = MPUI2CWrite(wSubAddress, wNbytes, wData, 1)
+		errorCodeLabel.Text = Hex(rError)
+	End Sub
+
+	Private Sub Command7_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles readCommand.Click
+		Dim rData As Byte
+		Dim rError As Object
+		Dim rSubAddress, rNbytes As Byte
+		rSubAddress = "&H" & deviceAddress.Text
+		rNbytes = "&H" & nBytes.Text
+		rError = MPUI2CRead(rSubAddress, rNbytes, rData, 1)
+		readDataLabel.Text = Hex(rData)
+		errorCodeLabel.Text = Hex(rError)
+	End Sub
+
+	Private Sub GetFrequency_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles getFrequencyButton.Click
+		Dim i As Integer
+		i = MPUGetI2CFrequency()
+		Label3.Text = i
+	End Sub
+
+	Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles readDLLVersionButton.Click
+		Dim DllVersion As Integer
+		DllVersion = MPUSBGetDLLVersion()
+		' Each nibble becomes one dotted field. The masked values are exact multiples of their
+		' divisors, so the Double division gives whole numbers: &H1234 shows as 1.2.3.4.
+		Label2.Text = CStr((DllVersion And CLng("&HF000")) / CDbl("&H1000")) & "." & CStr((DllVersion And CLng("&H0F00")) / CDbl("&H0100")) & "." & CStr((DllVersion And CLng("&H00F0")) / CDbl("&H0010")) & "." & CStr((DllVersion And CLng("&H000F")))
+	End Sub
+
+	Private Sub exitButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles exitButton.Click
+		Me.Close()
+	End Sub
+
+	Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles readDeviceFWButton.Click
+		Dim devicever As Integer
+		devicever = MPUSBGetDeviceVersion()
+		' The low byte's nibbles come before the dot and the high byte's after it, so &H0123 shows
+		' as 23.01.
+		Label1.Text = CStr((devicever And CLng("&H00F0")) / CDbl("&H0010")) & CStr((devicever And CLng("&H000F"))) & "." & CStr((devicever And CLng("&HF000")) / CDbl("&H1000")) & CStr((devicever And CLng("&H0F00")) / CDbl("&H0100"))
+	End Sub
+
+	Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles resetButton.Click
+		MPUReset()
+	End Sub
+End Class
