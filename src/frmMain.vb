@@ -128,9 +128,9 @@ Friend Class frmMain
 	Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles readDeviceFWButton.Click
 		Dim devicever As Integer
 		devicever = MPUSBGetDeviceVersion()
-		' The low byte's nibbles come before the dot and the high byte's after it, so &H0123 shows
-		' as 23.01.
-		Label1.Text = CStr((devicever And CLng("&H00F0")) / CDbl("&H0010")) & CStr((devicever And CLng("&H000F"))) & "." & CStr((devicever And CLng("&HF000")) / CDbl("&H1000")) & CStr((devicever And CLng("&H0F00")) / CDbl("&H0100"))
+		' The high byte's nibbles come before the dot and the low byte's after it, so &H0103 shows
+		' as 01.03.
+		Label1.Text = CStr((devicever And CLng("&HF000")) / CDbl("&H1000")) & CStr((devicever And CLng("&H0F00")) / CDbl("&H0100")) & "." & CStr((devicever And CLng("&H00F0")) / CDbl("&H0010")) & CStr((devicever And CLng("&H000F")))
 	End Sub
 
 	Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles resetButton.Click
