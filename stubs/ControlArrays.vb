@@ -1,8 +1,5 @@
 ' Stand-in for the VB6 compatibility library (Microsoft.VisualBasic.Compatibility), which can't be had
 ' here. It holds only what frmMain's designer calls: control arrays that keep each control under its index.
-Imports System.Collections.Generic
-Imports System.ComponentModel
-Imports System.Windows.Forms
 
 Namespace Global.Microsoft.VisualBasic.Compatibility.VB6
 

@@ -1,6 +1,3 @@
-Imports System.Windows.Forms
-Imports Project1
-
 ' Each test drives the real frmMain against the driver stand-in, as a user would.
 Public Class FormTests
 
@@ -53,7 +50,7 @@ Public Class FormTests
 
     <Fact>
     Public Sub StartOpensTheMainWindowAsDefaultInstance()
-        Dim opened, defaultInstance As frmMain
+        Dim opened As frmMain = Nothing, defaultInstance As frmMain = Nothing
         Dim visible As Boolean
         Dim controlCount As Integer
         RunProgram(Sub(window)
