@@ -43,8 +43,9 @@ Friend Class frmMain
 
 	Private Sub Command10_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles writeArrayCommand.Click
 		Dim rError As Byte
-		' An upper bound of 8 gives nine elements; only 0 to 7 are filled, so wData(8) stays zero.
-		Dim wData(8) As Byte
+		' The upper bound is at least 8 and never below the count, so the driver reads no further than
+		' the array; what the boxes don't fill stays zero.
+		Dim wData(Math.Max(8, CInt(nBytesArray.Text))) As Byte
 		' Text is parsed as hex into a Byte. Empty or non-hex text throws, and values over FF
 		' overflow.
 		wData(0) = "&H" & Text10.Text
@@ -60,7 +61,8 @@ Friend Class frmMain
 	End Sub
 
 	Private Sub Command11_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles readArrayCommand.Click
-		Dim rData(8) As Byte
+		' The upper bound is never below the count, so the driver writes no further than the array.
+		Dim rData(Math.Max(8, CInt(nBytesArray.Text))) As Byte
 
 		Dim rError As Byte
 		rError = MPUI2CReadArray(CByte("&H" & deviceAddress.Text), CShort("&H" & subAddress.Text), CInt(nBytesArray.Text), rData(0))
@@ -87,23 +89,25 @@ Friend Class frmMain
 		Dim rError As Byte
 		Dim wSubAddress As Byte
 		Dim wNbytes As Byte
-		Dim wData As Byte
+		' A Byte count reaches FF, so the buffer holds that many; the bytes past the first stay zero.
+		Dim wData(255) As Byte
 		wSubAddress = "&H" & deviceAddress.Text
 		' The count is parsed as hex here, whereas nBytesArray is read as decimal by CInt.
 		wNbytes = "&H" & nBytes.Text
-		wData = "&H" & writeData.Text
-		rError = MPUI2CWrite(wSubAddress, wNbytes, wData, 1)
+		wData(0) = "&H" & writeData.Text
+		rError = MPUI2CWrite(wSubAddress, wNbytes, wData(0), 1)
 		errorCodeLabel.Text = Hex(rError)
 	End Sub
 
 	Private Sub Command7_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles readCommand.Click
-		Dim rData As Byte
+		' A Byte count reaches FF, so the buffer holds that many; the first byte is shown.
+		Dim rData(255) As Byte
 		Dim rError As Object
 		Dim rSubAddress, rNbytes As Byte
 		rSubAddress = "&H" & deviceAddress.Text
 		rNbytes = "&H" & nBytes.Text
-		rError = MPUI2CRead(rSubAddress, rNbytes, rData, 1)
-		readDataLabel.Text = Hex(rData)
+		rError = MPUI2CRead(rSubAddress, rNbytes, rData(0), 1)
+		readDataLabel.Text = Hex(rData(0))
 		errorCodeLabel.Text = Hex(rError)
 	End Sub
 

@@ -107,6 +107,15 @@ Public Class FormTests
             form.readCommand.PerformClick()
             Assert.Equal("44", form.readDataLabel.Text)
             Assert.Equal("0", form.errorCodeLabel.Text)
+            form.writeCommand.PerformClick()
+            form.nBytes.Text = "FF"
+            form.readCommand.PerformClick()
+            Assert.Equal("44", form.readDataLabel.Text)
+            ' Bytes past the one typed go out as zero.
+            form.nBytes.Text = "9"
+            form.writeData.Text = "10"
+            form.writeCommand.PerformClick()
+            Assert.Equal("0 0 0 0 0 0 0 0", ReadArray(form, "10", "8"))
         End Using
     End Sub
 
@@ -117,6 +126,7 @@ Public Class FormTests
             Assert.Equal("0", form.errorCodeArrayLabel.Text)
             Assert.Equal("1 2 3 4 5 6 7 FF", ReadArray(form, "01", "8"))
             Assert.Equal("0", form.errorCodeArrayLabel.Text)
+            Assert.Equal("1 2 3 4 5 6 7 FF", ReadArray(form, "01", "1000"))
         End Using
     End Sub
 
