@@ -87,15 +87,15 @@ Friend Class frmMain
 
 	Private Sub Command6_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles writeCommand.Click
 		Dim rError As Byte
-		Dim wSubAddress As Byte
+		Dim wAddress As Byte
 		Dim wNbytes As Byte
 		' A Byte count reaches FF, so the buffer holds that many; the bytes past the first stay zero.
 		Dim wData(255) As Byte
-		wSubAddress = "&H" & deviceAddress.Text
+		wAddress = "&H" & deviceAddress.Text
 		' The count is parsed as hex here, whereas nBytesArray is read as decimal by CInt.
 		wNbytes = "&H" & nBytes.Text
 		wData(0) = "&H" & writeData.Text
-		rError = MPUI2CWrite(wSubAddress, wNbytes, wData(0), 1)
+		rError = MPUI2CWrite(wAddress, wNbytes, wData(0), 1)
 		errorCodeLabel.Text = Hex(rError)
 	End Sub
 
@@ -103,10 +103,10 @@ Friend Class frmMain
 		' A Byte count reaches FF, so the buffer holds that many; the first byte is shown.
 		Dim rData(255) As Byte
 		Dim rError As Object
-		Dim rSubAddress, rNbytes As Byte
-		rSubAddress = "&H" & deviceAddress.Text
+		Dim rAddress, rNbytes As Byte
+		rAddress = "&H" & deviceAddress.Text
 		rNbytes = "&H" & nBytes.Text
-		rError = MPUI2CRead(rSubAddress, rNbytes, rData(0), 1)
+		rError = MPUI2CRead(rAddress, rNbytes, rData(0), 1)
 		readDataLabel.Text = Hex(rData(0))
 		errorCodeLabel.Text = Hex(rError)
 	End Sub
