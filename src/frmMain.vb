@@ -81,8 +81,7 @@ Friend Class frmMain
 	End Sub
 
 	Private Sub Command5_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles setFrequencyButton.Click
-		Dim rError As Integer
-		rError = MPUSetI2CFrequency(CShort(Text1.Text))
+		MPUSetI2CFrequency(CShort(Text1.Text))
 	End Sub
 
 	Private Sub Command6_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles writeCommand.Click
@@ -112,9 +111,7 @@ Friend Class frmMain
 	End Sub
 
 	Private Sub GetFrequency_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles getFrequencyButton.Click
-		Dim i As Integer
-		i = MPUGetI2CFrequency()
-		Label3.Text = i
+		Label3.Text = MPUGetI2CFrequency()
 	End Sub
 
 	Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles readDLLVersionButton.Click
