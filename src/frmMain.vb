@@ -65,7 +65,7 @@ Friend Class frmMain
 		Dim rData(Math.Max(8, CInt(nBytesArray.Text))) As Byte
 
 		Dim rError As Byte
-		rError = MPUI2CReadArray(CByte("&H" & deviceAddress.Text), CShort("&H" & subAddress.Text), CInt(nBytesArray.Text), rData(0))
+		rError = MPUI2CReadArray(CByte("&H" & deviceAddress.Text), CByte("&H" & subAddress.Text), CInt(nBytesArray.Text), rData(0))
 		' On a nonzero error code the eight result labels keep their previous values.
 		If (rError = 0) Then
 			Label30.Text = Hex(rData(0))
@@ -119,7 +119,7 @@ Friend Class frmMain
 		DllVersion = MPUSBGetDLLVersion()
 		' Each nibble becomes one dotted field. The masked values are exact multiples of their
 		' divisors, so the Double division gives whole numbers: &H1234 shows as 1.2.3.4.
-		Label2.Text = CStr((DllVersion And CLng("&HF000")) / CDbl("&H1000")) & "." & CStr((DllVersion And CLng("&H0F00")) / CDbl("&H0100")) & "." & CStr((DllVersion And CLng("&H00F0")) / CDbl("&H0010")) & "." & CStr((DllVersion And CLng("&H000F")))
+		Label2.Text = CStr((DllVersion And &HF000) / &H1000) & "." & CStr((DllVersion And &H0F00) / &H0100) & "." & CStr((DllVersion And &H00F0) / &H0010) & "." & CStr((DllVersion And &H000F))
 	End Sub
 
 	Private Sub exitButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles exitButton.Click
@@ -131,7 +131,7 @@ Friend Class frmMain
 		devicever = MPUSBGetDeviceVersion()
 		' The high byte's nibbles come before the dot and the low byte's after it, so &H0103 shows
 		' as 01.03.
-		Label1.Text = CStr((devicever And CLng("&HF000")) / CDbl("&H1000")) & CStr((devicever And CLng("&H0F00")) / CDbl("&H0100")) & "." & CStr((devicever And CLng("&H00F0")) / CDbl("&H0010")) & CStr((devicever And CLng("&H000F")))
+		Label1.Text = CStr((devicever And &HF000) / &H1000) & CStr((devicever And &H0F00) / &H0100) & "." & CStr((devicever And &H00F0) / &H0010) & CStr((devicever And &H000F))
 	End Sub
 
 	Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles resetButton.Click
